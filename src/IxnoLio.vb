@@ -274,8 +274,8 @@ Public Class IxnoLio
                     Invoice.lblOriginal.Text = "(ORIGINAL FOR RECIPIENT)"
                     InvoiceSub.lblOriginal.Text = "(ORIGINAL FOR RECIPIENT)"
                 ElseIf Mode = "1" Then
-                    Invoice.lblOriginal.Text = "(DUBLICATE FOR RECIPIENT)"
-                    InvoiceSub.lblOriginal.Text = "(DUBLICATE FOR RECIPIENT)"
+                    Invoice.lblOriginal.Text = "(DUPLICATE FOR RECIPIENT)"
+                    InvoiceSub.lblOriginal.Text = "(DUPLICATE FOR RECIPIENT)"
                 ElseIf Mode = "2" Then
                     Invoice.lblOriginal.Text = "(TRIPLICATE FOR RECIPIENT)"
                     InvoiceSub.lblOriginal.Text = "(TRIPLICATE FOR RECIPIENT)"
