@@ -62,9 +62,10 @@ Namespace Global.Fennoren.Web.Help
         Public Shared Sub GetTaxBreakUpResult(ByVal con As DbConnection, ByVal parameters As Hashtable, ByVal procedureName As String, ByVal keepConnectionOpen As Boolean, ByVal transaction As DbTransaction, ByVal result As DataSet, ByVal tableNames() As String, ByVal commandTimeout As Object)
             ' The cursors live only as long as the transaction that opens them.
             Dim ownTransaction As DbTransaction = If(transaction Is Nothing, con.BeginTransaction(), Nothing)
+            Dim activeTransaction As DbTransaction = If(transaction, ownTransaction)
             Try
                 Dim cursorNames As New List(Of String)
-                Using cmd As DbCommand = NewProcedureCommand(con, If(transaction, ownTransaction), procedureName, parameters)
+                Using cmd As DbCommand = NewProcedureCommand(con, activeTransaction, procedureName, parameters)
                     If commandTimeout IsNot Nothing Then cmd.CommandTimeout = CInt(commandTimeout)
                     Using reader As DbDataReader = cmd.ExecuteReader()
                         While reader.Read()
@@ -74,7 +75,7 @@ Namespace Global.Fennoren.Web.Help
                 End Using
                 For i As Integer = 0 To cursorNames.Count - 1
                     Dim table As New DataTable(If(tableNames Is Nothing, cursorNames(i), tableNames(i)))
-                    Using cmd As DbCommand = NewCommand(con, If(transaction, ownTransaction), "FETCH ALL FROM """ & cursorNames(i).Replace("""", """""") & """")
+                    Using cmd As DbCommand = NewCommand(con, activeTransaction, "FETCH ALL FROM """ & cursorNames(i).Replace("""", """""") & """")
                         Using reader As DbDataReader = cmd.ExecuteReader()
                             For field As Integer = 0 To reader.FieldCount - 1
                                 table.Columns.Add(reader.GetName(field), GetType(String))

@@ -6,8 +6,7 @@ Namespace Global.Fennoren.Shopaid.Data4Sql
     Public Class Store
 
         Public Sub New(ByVal filter As String, ByVal con As DbConnection)
-            Using cmd As DbCommand = con.CreateCommand()
-                cmd.CommandText = "SELECT Precision FROM Store WHERE " & filter
+            Using cmd As DbCommand = Fennoren.Web.Help.Helper.NewCommand(con, Nothing, "SELECT Precision FROM Store WHERE " & filter)
                 Precision = CInt(cmd.ExecuteScalar())
             End Using
         End Sub
@@ -21,8 +20,7 @@ Namespace Global.Fennoren.Shopaid.Data4Sql
 
         ''' <summary>The client's name, from setup.</summary>
         Public Shared Function GetClientName(ByVal con As DbConnection) As String
-            Using cmd As DbCommand = con.CreateCommand()
-                cmd.CommandText = "SELECT ClientName FROM Setup"
+            Using cmd As DbCommand = Fennoren.Web.Help.Helper.NewCommand(con, Nothing, "SELECT ClientName FROM Setup")
                 Return Convert.ToString(cmd.ExecuteScalar())
             End Using
         End Function

@@ -39,13 +39,10 @@ Namespace DevExpress.XtraReports.UI
             If TypeOf DataSource Is DataSet AndAlso CType(DataSource, DataSet).Tables.Contains(DataMember) Then
                 rowCount = CType(DataSource, DataSet).Tables(DataMember).Rows.Count
             End If
-            If rowCount < 0 Then
-                PlaceBody(Bands.OfType(Of DetailBand)().FirstOrDefault(), -1)
-            Else
-                For rowIndex As Integer = 0 To rowCount - 1
-                    PlaceBody(Bands.OfType(Of DetailBand)().FirstOrDefault(), rowIndex)
-                Next
-            End If
+            Dim detail As DetailBand = Bands.OfType(Of DetailBand)().FirstOrDefault()
+            For Each rowIndex As Integer In If(rowCount < 0, {-1}, Enumerable.Range(0, rowCount))
+                PlaceBody(detail, rowIndex)
+            Next
             For Each footer As GroupFooterBand In Bands.OfType(Of GroupFooterBand)()
                 PlaceBody(footer, rowCount - 1)
             Next
