@@ -7,10 +7,11 @@ CREATE TABLE Setup (
     ClientName text NOT NULL
 );
 
+-- A store whose brand is not set (NULL) has no StoreBrandName in its print-out details.
 CREATE TABLE Store (
     StoreCode integer PRIMARY KEY,
     StoreName text NOT NULL,
-    StoreBrandName text NOT NULL DEFAULT '',
+    StoreBrandName text,
     Address1 text NOT NULL DEFAULT '',
     Address2 text NOT NULL DEFAULT '',
     Address3 text NOT NULL DEFAULT '',

@@ -295,7 +295,7 @@ Public Class IxnoLio
             ss = ""
             ' The signature line shows "for" followed by this name: the store brand when it is
             ' set, otherwise the client name from setup.
-            If Not StrgxmlDetailGSTin.Attributes("StoreBrandName").Value = "" Then
+            If Not StrgxmlDetailGSTin.Attributes("StoreBrandName") Is Nothing AndAlso StrgxmlDetailGSTin.Attributes("StoreBrandName").Value <> "" Then
                 ss = StrgxmlDetailGSTin.Attributes("StoreBrandName").Value
             Else
                 ss = Shopaid.Data4Sql.Setup.GetClientName(Con)

@@ -121,6 +121,9 @@ Public Class InvoicePrintTests
                      noBrand.SkipWhile(Function(l) l <> "Buyer").Take(7).ToArray())
         Assert.Contains("for Sample Retail Ltd", noBrand)
         Assert.Contains(" | Total |  |  |  |  |  | 13 |  |  | ₹ 844", noBrand)
+        Dim brandNotSet As List(Of String) = Print(3, "TEST", 4, "2026-12-03")(0).Lines
+        Assert.Equal("City Stores Nashik", brandNotSet(brandNotSet.IndexOf("Buyer") + 1))
+        Assert.Contains("for Sample Retail Ltd", brandNotSet)
     End Sub
 
     <Fact>

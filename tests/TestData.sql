@@ -1,5 +1,6 @@
 -- GRNs that only the tests use, made anew by each test run. NetAmount is the lines' value and tax.
 DELETE FROM GRNHeader WHERE GRNSeries = 'TEST';
+DELETE FROM Store WHERE StoreCode = 3;
 
 -- 1: long enough for two invoice pages, at one HSN code.
 INSERT INTO GRNHeader (StoreCode, GRNDate, GRNSeries, GRNNumber, SupplierCode) VALUES (1, '2026-12-03', 'TEST', 1, 101);
@@ -17,6 +18,12 @@ INSERT INTO GRNHeader (StoreCode, GRNDate, GRNSeries, GRNNumber, SupplierCode) V
 INSERT INTO GRNDetail (TransId, SNo, ProductName, HSNCode, TaxCode, UnitPrice, UnitDesc, StockReceived)
     VALUES (currval('grnheader_transid_seq'), 1, 'Soap 100g', '3401', 2, 35.50, 'Nos', 10),
            (currval('grnheader_transid_seq'), 2, 'Shampoo 200ml', '3305', 2, 120, 'Bottle', 3);
+
+-- 4: at a store whose brand is not set.
+INSERT INTO Store (StoreCode, StoreName) VALUES (3, 'City Stores Nashik');
+INSERT INTO GRNHeader (StoreCode, GRNDate, GRNSeries, GRNNumber, SupplierCode) VALUES (3, '2026-12-03', 'TEST', 4, 101);
+INSERT INTO GRNDetail (TransId, SNo, ProductName, HSNCode, TaxCode, UnitPrice, UnitDesc, StockReceived)
+    VALUES (currval('grnheader_transid_seq'), 1, 'Salt 1kg', '2501', 1, 25, 'Packet', 10);
 
 UPDATE GRNHeader h SET NetAmount = (SELECT sum(v.BaseValue + v.TotalTax) FROM GRNLineValue v WHERE v.TransId = h.TransId)
     WHERE h.GRNSeries = 'TEST';
