@@ -15,7 +15,6 @@ Public Class IxnoLio
     Implements Fennoren.Shopaid.Interfaces.IInvoicePrint
 
     Private Con As DbConnection
-    Private Cmd As DbCommand
 
     ''' <summary>
     ''' Builds the goods-receipt invoice and the HSN tax report from the properties set on this
@@ -28,21 +27,15 @@ Public Class IxnoLio
         Dim sHdrCopyXML As String
         Dim HdrCopyDs As DataSet
         Dim sInvNo As String
-        Dim iTempDayDiff As Integer
         Dim ht As Hashtable
-        Dim strgBillAddress As String
-        Dim qty_precision, amt_precision, sFormatString As String
+        Dim qty_precision, amt_precision As String
         Dim Invoice As RIxnoLio
         Dim InvoiceSub As RIxnoLioSub
-        Dim vatdataset As DataSet
-        Dim sbR As StringBuilder
         Dim sReader As StringReader
         Dim sGSTInDetailsXML As String
         Dim StrgxmlDetailGSTin As System.Xml.XmlNode
         Dim xmlDocumentGSTin As System.Xml.XmlDocument
         Dim sDate As String
-        Dim Unitdev As Double = 0
-        Dim sSuppGSTInDetailsXML As String
         Dim StrgxmlDetailGSTinSupp As System.Xml.XmlNode
         Dim xmlDocumentGSTinSupp As System.Xml.XmlDocument
         Dim totalquantity, totalFree, totalNetamt, totaltax As Double
@@ -340,7 +333,7 @@ Public Class IxnoLio
             ds1 = New DataSet()
 
             Web.Help.Helper.GetTaxBreakUpResult(Con, ht, "SSP_GetTaxBreakUp4Transaction", True, Nothing, ds1, Nothing, Nothing)
-            Dim taxamt, netamount, RoundAmt As Double
+            Dim taxamt, netamount As Double
             ' Each amount is formatted to amt_precision and parsed back before it is summed, so
             ' the totals add rounded values. With "0.00", for example, 10.004 is added as 10.00.
             ' The rate column receives text with "%", so it must accept strings.
@@ -451,12 +444,9 @@ Public Class IxnoLio
 
             Web.Help.Helper.GetTaxBreakUpResult(Con, ht, "SSP_GetTaxBreakUp4Transaction", True, Nothing, ds1, Nothing, Nothing)
 
-            Dim amt1, amt2 As Double
             Dim fntName As String = "Tahoma"
             Dim fntSize As Integer = 8
             Dim fnt As New Font(fntName, fntSize, FontStyle.Regular)
-            Dim col1TaxDesc As String = ""
-            Dim col1EffectiveTaxPer As String = ""
             Dim dt As DataTable = ds1.Tables(0)
             ' The first breakup row fills the fixed labels on the invoice. Every later row appends
             ' a new row to XrTable7. If the table is empty, those labels are left unchanged.
@@ -715,7 +705,6 @@ Public Class IxnoLio
             Print_Type = value
         End Set
     End Property
-    Private Print_FromStoreCode As Integer
     Private Print_isTempGrn As Boolean
     ''' <summary>
     ''' When True, CreatePrint reads header and detail through the temporary procedures.
