@@ -282,10 +282,9 @@ Public Class IxnoLio
             End If
 
 
-            Dim transTempValidity As Integer = CType(HdrCopyDs.Tables(0).Rows(0)("TransactionValidity"), Integer)
-            Dim StrTransId As Integer = CType(HdrCopyDs.Tables(0).Rows(0)("TransId"), Integer)
+            Dim transTempValidity As Integer = HdrCopyDs.Tables(0).Rows(0)("TransactionValidity")
+            Dim StrTransId As Integer = HdrCopyDs.Tables(0).Rows(0)("TransId")
 
-            ss = ""
             ' The signature line shows "for" followed by this name: the store brand when it is
             ' set, otherwise the client name from setup.
             If Not StrgxmlDetailGSTin.Attributes("StoreBrandName") Is Nothing AndAlso StrgxmlDetailGSTin.Attributes("StoreBrandName").Value <> "" Then
@@ -407,7 +406,7 @@ Public Class IxnoLio
             ' rows (4 + 4 + 3 = 11). No padding happens when there are no products or when the
             ' count already exceeds 11.
             If ds.Tables(0).Rows.Count > 0 AndAlso (ds.Tables(0).Rows.Count + iRowsAdded <= 11) Then
-                For i As Integer = ds.Tables(0).Rows.Count + iRowsAdded + 1 To 11 Step +1
+                For i As Integer = ds.Tables(0).Rows.Count + iRowsAdded + 1 To 11
                     ds.Tables(0).Rows.Add()
                 Next i
             End If
@@ -444,18 +443,15 @@ Public Class IxnoLio
 
             Web.Help.Helper.GetTaxBreakUpResult(Con, ht, "SSP_GetTaxBreakUp4Transaction", True, Nothing, ds1, Nothing, Nothing)
 
-            Dim fntName As String = "Tahoma"
-            Dim fntSize As Integer = 8
-            Dim fnt As New Font(fntName, fntSize, FontStyle.Regular)
+            Dim fnt As New Font("Tahoma", 8, FontStyle.Regular)
             Dim dt As DataTable = ds1.Tables(0)
             ' The first breakup row fills the fixed labels on the invoice. Every later row appends
             ' a new row to XrTable7. If the table is empty, those labels are left unchanged.
             For iRow As Integer = 0 To dt.Rows.Count - 1
                 Dim dr As DataRow = dt.Rows(iRow)
-                Dim iCounter As Integer = iRow + 1
 
 
-                If iCounter = 1 Then
+                If iRow = 0 Then
                     If dr("Description") <> "" Then
                         Invoice.lblDTax.Text = dr("Description")
                     Else
