@@ -21,7 +21,7 @@ Public Class IxnoLio
     ''' object, and returns the invoice report with the HSN pages appended.
     ''' </summary>
     Public Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IInvoicePrint.CreatePrint
-        Dim ss As String = ""
+        Dim sBrandOrSetupName As String = ""
         Dim DetailXML As String
         Dim ds1, ds As DataSet
         Dim sHdrCopyXML As String
@@ -51,7 +51,7 @@ Public Class IxnoLio
             ' amt_precision is a format string taken from the store's precision setting and is
             ' used for every amount on both reports.
             amt_precision = Web.Help.Helper.GetPrecision4FormatFnc(store.Precision)
-            Dim StrConfig As Integer = Web.Help.Helper.GetOptionValue4ParamKey("GSTPrintConfigColumn", Print_StoreCode, Con, Nothing)
+            Dim iGSTPrintConfigColumn As Integer = Web.Help.Helper.GetOptionValue4ParamKey("GSTPrintConfigColumn", Print_StoreCode, Con, Nothing)
             qty_precision = "0"
             Invoice = New RIxnoLio
             InvoiceSub = New RIxnoLioSub
@@ -283,14 +283,14 @@ Public Class IxnoLio
 
 
             Dim transTempValidity As Integer = HdrCopyDs.Tables(0).Rows(0)("TransactionValidity")
-            Dim StrTransId As Integer = HdrCopyDs.Tables(0).Rows(0)("TransId")
+            Dim iTransId As Integer = HdrCopyDs.Tables(0).Rows(0)("TransId")
 
             ' The signature line shows "for" followed by this name: the store brand when it is
             ' set, otherwise the client name from setup.
             If Not StrgxmlDetailGSTin.Attributes("StoreBrandName") Is Nothing AndAlso StrgxmlDetailGSTin.Attributes("StoreBrandName").Value <> "" Then
-                ss = StrgxmlDetailGSTin.Attributes("StoreBrandName").Value
+                sBrandOrSetupName = StrgxmlDetailGSTin.Attributes("StoreBrandName").Value
             Else
-                ss = Shopaid.Data4Sql.Setup.GetClientName(Con)
+                sBrandOrSetupName = Shopaid.Data4Sql.Setup.GetClientName(Con)
             End If
 
             ' The invoice number joins the series with the GRN number from the header, not with
@@ -592,8 +592,8 @@ Public Class IxnoLio
                     Invoice.XrTable7.Rows.Add(tRow)
                 End If
             Next
-            Invoice.BrandORsetupName.Text = "for " & ss
-            InvoiceSub.BrandORsetupName.Text = "for " & ss
+            Invoice.BrandORsetupName.Text = "for " & sBrandOrSetupName
+            InvoiceSub.BrandORsetupName.Text = "for " & sBrandOrSetupName
             Invoice.lblSign.Text = "Authorised Signatory"
             InvoiceSub.lblSign.Text = "Authorised Signatory"
 
